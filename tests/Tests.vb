@@ -1,0 +1,9 @@
+Public Class Tests
+    <Fact>
+    Public Sub SettingsSaveAndReloadThroughTheDefaultInstance()
+        Dim settings = My.Settings
+        Assert.Same(My.MySettings.Default, settings)
+        settings.Save()
+        settings.Reload()
+    End Sub
+End Class
